@@ -10,6 +10,7 @@ Namespace ASP
     <System.Runtime.CompilerServices.CompilerGlobalScope()>
     Partial Public Class admin_passwords_bulkpasswordresets_aspx
         Inherits Global.admin_passwords_bulkpasswordresets
+        Implements System.Web.SessionState.IRequiresSessionState
 
         Private Shared __initialized As Boolean
         ''' <summary>
@@ -68,7 +69,7 @@ Namespace ASP
             End If
         End Function
 
-        Private Sub __PageInspector_SetTraceData(parameters As Object())
+        Private Sub __PageInspector_SetTraceData(ParamArray parameters As Object())
             If __PageInspector_SetTraceDataMethod IsNot Nothing Then
                 __PageInspector_SetTraceDataMethod.Invoke(Nothing, parameters)
             End If
