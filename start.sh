@@ -8,6 +8,7 @@ port=${1:-${PORT:-8080}}
 dotnet build "$here/src/App.vbproj" -nologo -v quiet >/dev/null
 site=$(cd "${SITE_ROOT:-$here/src}" && pwd)
 scratch=$(mktemp -d)
+chmod 755 "$scratch"  # nginx workers run as nobody and keep request bodies here
 fastcgi_port=$(python3 -c 'import socket; s = socket.socket(); s.bind(("127.0.0.1", 0)); print(s.getsockname()[1])')
 sed -e "s#@SCRATCH@#$scratch#g" -e "s#@PORT@#$port#g" -e "s#@SITE@#$site#g" -e "s#@FASTCGI_PORT@#$fastcgi_port#g" \
     "$here/nginx.conf" > "$scratch/nginx.conf"

@@ -1,4 +1,4 @@
-' Stand-in for the product's business layer: common helpers used by the page.
+' Business layer: common helpers used by the page.
 Namespace Passwordstate
 
     Public Class Common

@@ -1,4 +1,4 @@
-' Stand-in for the product's database access: the data lives in one XML DataSet file
+' Data access: the data lives in one XML DataSet file
 ' (appSetting "DataFile", with its inline schema), read on every call and written back whole.
 ' Callers hold SyncLock DataStore.Lock around Load (and Save) so reads and writes never overlap.
 Namespace Passwordstate

@@ -1,4 +1,4 @@
-' Stand-in for the product's business layer: saved grid page sizes, keyed by grid name and
+' Business layer: saved grid page sizes, keyed by grid name and
 ' screen resolution. Page size 0 means paging off.
 Namespace Passwordstate
 

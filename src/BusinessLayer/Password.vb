@@ -1,4 +1,4 @@
-' Stand-in for the product's business layer: password records and queueing their resets.
+' Business layer: password records and queueing their resets.
 Namespace Passwordstate
 
     Public Class Password

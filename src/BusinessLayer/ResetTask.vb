@@ -1,4 +1,4 @@
-' Stand-in for the product's business layer: the queue of password resets.
+' Business layer: the queue of password resets.
 Namespace Passwordstate
 
     Public Class ResetTask

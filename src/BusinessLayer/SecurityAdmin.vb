@@ -1,4 +1,4 @@
-' Stand-in for the product's business layer: security administrator roles.
+' Business layer: security administrator roles.
 Namespace Passwordstate
 
     Public Class SecurityAdmin

@@ -1,4 +1,4 @@
-' Stand-in for the product's business layer: site locations.
+' Business layer: site locations.
 Namespace Passwordstate
 
     Public Class SiteLocation

@@ -1,4 +1,4 @@
-' Stand-in for the product's business layer: users.
+' Business layer: users.
 Namespace Passwordstate
 
     Public Class User

@@ -1,6 +1,8 @@
 ' Stand-in for Telerik.Web.UI (Telerik's ASP.NET AJAX controls), which no registry serves here.
 ' The script manager, the containers, the AJAX manager (full postbacks only: its settings cause no
-' partial rendering) and the skin registrar.
+' partial rendering) and the skin registrar, with the one skin image that the page asks for.
+
+<Assembly: WebResource("Telerik.Web.UI.Skins.Metro.Common.radActionsSprite.png", "image/png")>
 
 Namespace Telerik.Web.UI
 
