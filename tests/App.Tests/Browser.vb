@@ -124,3 +124,14 @@ Public Class Browser
         Return CInt(Regex.Match(Html, "Total Records: (\d+)").Groups(1).Value)
     End Function
 End Class
+
+Public Module FormChanges
+    ''' <summary>Form fields to change in a postback, as name, value, name, value, ...</summary>
+    Public Function Changes(ParamArray pairs As String()) As Dictionary(Of String, String)
+        Dim result As New Dictionary(Of String, String)
+        For index = 0 To pairs.Length - 1 Step 2
+            result(pairs(index)) = pairs(index + 1)
+        Next
+        Return result
+    End Function
+End Module

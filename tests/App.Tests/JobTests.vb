@@ -9,14 +9,6 @@ Public Class JobTests
         site.ResetData()
     End Sub
 
-    Private Function Changes(ParamArray pairs As String()) As Dictionary(Of String, String)
-        Dim result As New Dictionary(Of String, String)
-        For index = 0 To pairs.Length - 1 Step 2
-            result(pairs(index)) = pairs(index + 1)
-        Next
-        Return result
-    End Function
-
     <Fact>
     Public Sub Job01_OpeningShowsSitesUsersScheduleResultsQueueAndTheme()
         Site.Queue({1, 4, New Date(2026, 3, 1, 9, 5, 0)})
