@@ -13,9 +13,9 @@ Namespace Telerik.Web.UI
         Public Property Skin As String
 
         ''' <summary>The rows of the data source: a DataTable gives its DataRowViews.</summary>
-        Protected Function DataRows() As IEnumerable
-            If TypeOf DataSource Is ComponentModel.IListSource Then Return DirectCast(DataSource, ComponentModel.IListSource).GetList()
-            Return If(DirectCast(DataSource, IEnumerable), New Object() {})
+        Friend Shared Function DataRows(dataSource As Object) As IEnumerable
+            If TypeOf dataSource Is ComponentModel.IListSource Then Return DirectCast(dataSource, ComponentModel.IListSource).GetList()
+            Return If(DirectCast(dataSource, IEnumerable), New Object() {})
         End Function
     End Class
 
@@ -87,7 +87,7 @@ Namespace Telerik.Web.UI
             MyBase.OnPreRender(e)
             Controls.Clear()
             Dim index = 0
-            For Each row In DataRows()
+            For Each row In DataRows(DataSource)
                 Dim item As New AutoCompleteBox.DropDownItem(row, index) With {.EnableViewState = False}
                 item.Text = CStr(DataBinder.GetPropertyValue(row, DataTextField))
                 item.Value = CStr(DataBinder.GetPropertyValue(row, DataValueField))

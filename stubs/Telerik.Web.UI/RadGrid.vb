@@ -170,12 +170,7 @@ Namespace Telerik.Web.UI
         ''' <summary>Binds with the data source set in this request, or raises NeedDataSource first when none was.</summary>
         Public Sub Rebind()
             If DataSource Is Nothing Then RaiseEvent NeedDataSource(Me, New GridNeedDataSourceEventArgs())
-            Dim rows As New List(Of Object)
-            If TypeOf DataSource Is ComponentModel.IListSource Then
-                rows.AddRange(DirectCast(DataSource, ComponentModel.IListSource).GetList().Cast(Of Object)())
-            ElseIf DataSource IsNot Nothing Then
-                rows.AddRange(DirectCast(DataSource, IEnumerable).Cast(Of Object)())
-            End If
+            Dim rows = RadDataBoundControl.DataRows(DataSource).Cast(Of Object)().ToList()
 
             Dim first = 0
             Dim count = rows.Count
