@@ -1,12 +1,14 @@
 ' Stand-in for Telerik.Web.UI (Telerik's ASP.NET AJAX controls), which no registry serves here.
 ' RadGrid: binds its data source (or raises NeedDataSource), shows one row per data row of the
 ' current page through its columns, pages with a plain pager, and carries each row's client data
-' keys for the page's client row events.
+' keys for the page's client row events. Header links sort by a column's SortExpression; a filter
+' box under a header keeps the rows whose DataField contains its text.
 
 Namespace Telerik.Web.UI
 
     Public MustInherit Class GridColumn
         Public Property UniqueName As String
+        Public Property DataField As String
         Public Property HeaderText As String = ""
         Public Property SortExpression As String
         Public Property DataType As Type
@@ -15,19 +17,30 @@ Namespace Telerik.Web.UI
         Public Property AllowFiltering As Boolean = True
         Public Property AutoPostBackOnFilter As Boolean
         Public Property CurrentFilterFunction As GridKnownFunction
+        Public Property FilterControlWidth As Unit
         Public Property Reorderable As Boolean = True
         Public ReadOnly Property HeaderStyle As New TableItemStyle()
         Public ReadOnly Property ItemStyle As New TableItemStyle()
 
         ''' <summary>Fills the row's cell for this column; the data item is Nothing when the row is rebuilt on a postback.</summary>
         Friend MustOverride Sub InitializeCell(cell As TableCell, dataItem As Object)
+
+        ''' <summary>The row's DataField value as text, as the filter compares it.</summary>
+        Friend Overridable Function FormatValue(dataItem As Object) As String
+            Return Convert.ToString(DataBinder.GetPropertyValue(dataItem, DataField))
+        End Function
+
+        Friend ReadOnly Property HasFilterBox As Boolean
+            Get
+                Return Visible AndAlso AllowFiltering AndAlso Not String.IsNullOrEmpty(DataField) AndAlso CurrentFilterFunction <> GridKnownFunction.NoFilter
+            End Get
+        End Property
     End Class
 
     Public Class GridTemplateColumn
         Inherits GridColumn
 
         Public Property ItemTemplate As ITemplate
-        Public Property DataField As String
 
         Friend Overrides Sub InitializeCell(cell As TableCell, dataItem As Object)
             ItemTemplate?.InstantiateIn(cell)
@@ -37,15 +50,17 @@ Namespace Telerik.Web.UI
     Public Class GridBoundColumn
         Inherits GridColumn
 
-        Public Property DataField As String
         Public Property DataFormatString As String
-        Public Property FilterControlWidth As Unit
 
         Friend Overrides Sub InitializeCell(cell As TableCell, dataItem As Object)
             If dataItem Is Nothing Then Return
-            Dim value = DataBinder.GetPropertyValue(dataItem, DataField)
-            cell.Text = HttpUtility.HtmlEncode(If(String.IsNullOrEmpty(DataFormatString), Convert.ToString(value), String.Format(DataFormatString, value)))
+            cell.Text = HttpUtility.HtmlEncode(FormatValue(dataItem))
         End Sub
+
+        Friend Overrides Function FormatValue(dataItem As Object) As String
+            If String.IsNullOrEmpty(DataFormatString) Then Return MyBase.FormatValue(dataItem)
+            Return String.Format(DataFormatString, DataBinder.GetPropertyValue(dataItem, DataField))
+        End Function
     End Class
 
     Public Class GridDateTimeColumn
@@ -167,10 +182,65 @@ Namespace Telerik.Web.UI
             End Set
         End Property
 
+        ''' <summary>The SortExpression that orders the rows, or Nothing while none does.</summary>
+        Private Property SortExpression As String
+            Get
+                Return CStr(ViewState("SortExpression"))
+            End Get
+            Set(value As String)
+                ViewState("SortExpression") = value
+            End Set
+        End Property
+
+        Private Property SortDescending As Boolean
+            Get
+                Return CBool(If(ViewState("SortDescending"), False))
+            End Get
+            Set(value As Boolean)
+                ViewState("SortDescending") = value
+            End Set
+        End Property
+
+        ''' <summary>The text of a column's filter box, "" while it filters nothing.</summary>
+        Private Property FilterText(column As GridColumn) As String
+            Get
+                Return If(CStr(ViewState("Filter$" & column.UniqueName)), "")
+            End Get
+            Set(value As String)
+                ViewState("Filter$" & column.UniqueName) = value
+            End Set
+        End Property
+
+        Private Function FilterColumns() As List(Of GridColumn)
+            Return Columns.Where(Function(c) AllowFilteringByColumn AndAlso c.HasFilterBox).ToList()
+        End Function
+
+        Private Function FilterBoxName(column As GridColumn) As String
+            Return UniqueID & "$Filter$" & column.UniqueName
+        End Function
+
+        ''' <summary>The rows whose text contains every filter box's text, in the sort's order; empty values sort first.</summary>
+        Private Function FilterAndSort(rows As IEnumerable(Of Object)) As List(Of Object)
+            Dim comparison = If(GroupingSettings.CaseSensitive, StringComparison.CurrentCulture, StringComparison.CurrentCultureIgnoreCase)
+            For Each column In FilterColumns()
+                Dim text = FilterText(column)
+                If text <> "" Then rows = rows.Where(Function(row) column.FormatValue(row).IndexOf(text, comparison) >= 0)
+            Next
+            If SortExpression IsNot Nothing Then
+                Dim key As Func(Of Object, Object) =
+                    Function(row)
+                        Dim value = DataBinder.GetPropertyValue(row, SortExpression)
+                        Return If(IsDBNull(value), Nothing, value)
+                    End Function
+                rows = If(SortDescending, rows.OrderByDescending(key), rows.OrderBy(key))
+            End If
+            Return rows.ToList()
+        End Function
+
         ''' <summary>Binds with the data source set in this request, or raises NeedDataSource first when none was.</summary>
         Public Sub Rebind()
             If DataSource Is Nothing Then RaiseEvent NeedDataSource(Me, New GridNeedDataSourceEventArgs())
-            Dim rows = RadDataBoundControl.DataRows(DataSource).Cast(Of Object)().ToList()
+            Dim rows = FilterAndSort(RadDataBoundControl.DataRows(DataSource).Cast(Of Object)())
 
             Dim first = 0
             Dim count = rows.Count
@@ -224,6 +294,18 @@ Namespace Telerik.Web.UI
                     CurrentPageIndex += 1
                 Case "Page$Prev"
                     CurrentPageIndex = Math.Max(0, CurrentPageIndex - 1)
+                Case "Filter"
+                    For Each column In FilterColumns()
+                        Dim text = If(Page.Request.Form(FilterBoxName(column)), "")
+                        If text <> FilterText(column) Then CurrentPageIndex = 0
+                        FilterText(column) = text
+                    Next
+                Case Else
+                    If eventArgument.StartsWith("Sort$") Then
+                        Dim expression = eventArgument.Substring("Sort$".Length)
+                        SortDescending = expression = SortExpression AndAlso Not SortDescending
+                        SortExpression = expression
+                    End If
             End Select
             Rebind()
         End Sub
@@ -250,11 +332,37 @@ Namespace Telerik.Web.UI
             writer.RenderBeginTag(HtmlTextWriterTag.Thead)
             writer.RenderBeginTag(HtmlTextWriterTag.Tr)
             For Each column In Columns.Where(Function(c) c.Visible)
-                Dim header As New TableHeaderCell() With {.Text = HttpUtility.HtmlEncode(column.HeaderText)}
+                Dim header As New TableHeaderCell()
                 header.ApplyStyle(column.HeaderStyle)
-                header.RenderControl(writer)
+                header.RenderBeginTag(writer)
+                If AllowSorting AndAlso Not String.IsNullOrEmpty(column.SortExpression) Then
+                    RenderPostBackLink(writer, "Sort$" & column.SortExpression, HttpUtility.HtmlEncode(column.HeaderText))
+                    If column.SortExpression = SortExpression Then writer.Write(If(SortDescending, " &#9660;", " &#9650;"))
+                Else
+                    writer.WriteEncodedText(column.HeaderText)
+                End If
+                header.RenderEndTag(writer)
             Next
             writer.RenderEndTag()
+            Dim boxColumns = FilterColumns()
+            If boxColumns.Count > 0 Then
+                writer.AddAttribute(HtmlTextWriterAttribute.Class, "rgFilterRow")
+                writer.RenderBeginTag(HtmlTextWriterTag.Tr)
+                For Each column In Columns.Where(Function(c) c.Visible)
+                    writer.RenderBeginTag(HtmlTextWriterTag.Td)
+                    If boxColumns.Contains(column) Then
+                        writer.AddAttribute(HtmlTextWriterAttribute.Type, "text")
+                        writer.AddAttribute(HtmlTextWriterAttribute.Name, FilterBoxName(column))
+                        writer.AddAttribute(HtmlTextWriterAttribute.Value, FilterText(column))
+                        If Not column.FilterControlWidth.IsEmpty Then writer.AddStyleAttribute(HtmlTextWriterStyle.Width, column.FilterControlWidth.ToString())
+                        If column.AutoPostBackOnFilter Then writer.AddAttribute("onchange", Page.ClientScript.GetPostBackEventReference(Me, "Filter"))
+                        writer.RenderBeginTag(HtmlTextWriterTag.Input)
+                        writer.RenderEndTag()
+                    End If
+                    writer.RenderEndTag()
+                Next
+                writer.RenderEndTag()
+            End If
             writer.RenderEndTag()
             writer.RenderBeginTag(HtmlTextWriterTag.Tbody)
             If Controls.Count = 0 Then
@@ -267,16 +375,16 @@ Namespace Telerik.Web.UI
             If AllowPaging AndAlso _pageCount > 1 Then
                 writer.AddAttribute(HtmlTextWriterAttribute.Class, "rgPager")
                 writer.RenderBeginTag(HtmlTextWriterTag.Div)
-                If CurrentPageIndex > 0 Then RenderPagerLink(writer, "Page$Prev", "&lt; Prev")
+                If CurrentPageIndex > 0 Then RenderPostBackLink(writer, "Page$Prev", "&lt; Prev")
                 writer.Write(" Page " & (CurrentPageIndex + 1) & " of " & _pageCount & " ")
-                If CurrentPageIndex < _pageCount - 1 Then RenderPagerLink(writer, "Page$Next", "Next &gt;")
+                If CurrentPageIndex < _pageCount - 1 Then RenderPostBackLink(writer, "Page$Next", "Next &gt;")
                 writer.RenderEndTag()
             End If
 
             writer.RenderEndTag()
         End Sub
 
-        Private Sub RenderPagerLink(writer As HtmlTextWriter, argument As String, text As String)
+        Private Sub RenderPostBackLink(writer As HtmlTextWriter, argument As String, text As String)
             writer.AddAttribute(HtmlTextWriterAttribute.Href, "javascript:" & Page.ClientScript.GetPostBackEventReference(Me, argument))
             writer.RenderBeginTag(HtmlTextWriterTag.A)
             writer.Write(text)

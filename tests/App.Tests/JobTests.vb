@@ -1,4 +1,4 @@
-' One test for each job of the page (see DESIGN.md, Jobs 1 to 13), through the page as the host runs it.
+' One test for each job of the page (see DESIGN.md, Jobs 1 to 15), through the page as the host runs it.
 <Collection("Site")>
 Public Class JobTests
     Private Shared ReadOnly UsCulture As New Globalization.CultureInfo("en-US")
@@ -167,5 +167,38 @@ Public Class JobTests
         Dim saved = Site.Data().Tables("GridSettings").Rows.Cast(Of DataRow)().Single()
         Assert.Equal({"BulkResetsQueue", "20"}, {saved("GridName").ToString(), saved("PageSize").ToString()})
         Assert.Equal(12, New Browser(Site).SignIn().RowKeys("RadGrid2", "PasswordID").Count)
+    End Sub
+
+    <Fact>
+    Public Sub Job14_AHeaderClickSortsAscendingTheNextDescendingAndPagingKeepsTheOrder()
+        Dim page = New Browser(Site).SignIn()
+
+        page.PostBack("RadGrid1", "Sort$Title")
+        Assert.Equal({3, 13, 1, 5, 6, 10, 11, 12, 2, 8}, page.RowKeys("RadGrid1", "PasswordID"))
+        Assert.Contains("Title</a> &#9650;", page.Grid("RadGrid1"))
+
+        page.PostBack("RadGrid1", "Sort$Title")
+        Assert.Equal({4, 9, 7, 8, 2, 12, 11, 10, 6, 5}, page.RowKeys("RadGrid1", "PasswordID"))
+        page.PostBack("RadGrid1", "Page$Next")
+        Assert.Equal({1, 13, 3}, page.RowKeys("RadGrid1", "PasswordID"))
+
+        page.PostBack("RadGrid1", "Sort$ResetStatus")
+        Assert.Equal({5, 6, 9}, page.RowKeys("RadGrid1", "PasswordID"))
+        Assert.Contains("Reset Status</a> &#9650;", page.Grid("RadGrid1"))
+    End Sub
+
+    <Fact>
+    Public Sub Job15_FilterBoxesKeepTheRowsContainingTheirTextIgnoringCaseAndCombine()
+        Dim page = New Browser(Site).SignIn()
+
+        page.PostBack("RadGrid1", "Filter", Changes("RadGrid1$Filter$Title", "london"))
+        Assert.Equal({10, 11, 12}, page.RowKeys("RadGrid1", "PasswordID"))
+
+        page.PostBack("RadGrid1", "Filter", Changes("RadGrid1$Filter$AccountType", "LINUX"))
+        Assert.Equal({11}, page.RowKeys("RadGrid1", "PasswordID"))
+
+        page.PostBack("RadGrid1", "Filter", Changes("RadGrid1$Filter$Title", "", "RadGrid1$Filter$AccountType", ""))
+        Assert.Equal(10, page.RowKeys("RadGrid1", "PasswordID").Count)
+        Assert.Contains("Page 1 of 2", page.Html)
     End Sub
 End Class

@@ -104,4 +104,24 @@ Public Class RuleTests
         Assert.Matches(Label, New Browser(Site).SignIn("ShowAccountTypeLabel=True").Grid("RadGrid1"))
         Assert.DoesNotMatch(Label, New Browser(Site).SignIn("ShowAccountTypeLabel=False").Grid("RadGrid1"))
     End Sub
+
+    <Fact>
+    Public Sub SortAndFilter_EmptyValuesSortFirst_AChangedFilterGoesToPageOne_BothKeptOnOtherPostbacks()
+        Dim ds = Site.Data()
+        ds.Tables("Passwords").Rows.Find(5)("Description") = DBNull.Value
+        ds.WriteXml(Site.DataFile, XmlWriteMode.WriteSchema)
+        Dim page = New Browser(Site).SignIn()
+
+        page.PostBack("RadGrid1", "Sort$Description")
+        Assert.Equal(5, page.RowKeys("RadGrid1", "PasswordID").First())
+
+        page.PostBack("RadGrid1", "Page$Next")
+        page.PostBack("RadGrid1", "Filter", Changes("RadGrid1$Filter$Title", "S"))
+        Assert.Contains("Page 1 of 2", page.Html)
+        Dim shown = page.RowKeys("RadGrid1", "PasswordID")
+        Assert.Equal(5, shown.First())
+
+        page.PostBack("NowButton")
+        Assert.Equal(shown, page.RowKeys("RadGrid1", "PasswordID"))
+    End Sub
 End Class
