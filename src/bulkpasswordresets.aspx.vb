@@ -146,9 +146,12 @@ Partial Public Class admin_passwords_bulkpasswordresets
 
         Dim DT As DataTable = New DataTable()
 
-        ' Only the site filter is passed here. The user filter is applied in SearchButton_Click
-        ' and AddAllRecordsButton_Click.
-        DT = Passwordstate.Password.QueryPasswords_AdminBulkReset("", "", Me.Sites.SelectedValue)
+        ' The same search as SearchButton_Click, so a rebind, sort or page keeps the chosen user.
+        If Me.UserAccounts.Entries.Count = "0" Then
+            DT = Passwordstate.Password.QueryPasswords_AdminBulkReset("", "", Me.Sites.SelectedValue)
+        Else
+            DT = Passwordstate.User.QueryLastAccessedVSUpdated(Me.UserAccounts.Entries(0).Value.ToString(), Me.UserOptions.SelectedValue, True, Me.Sites.SelectedValue)
+        End If
 
         RadGrid1.DataSource = DT
         Me.TotalRecordsLabel.Text = "Total Records: " & CStr(DT.Rows.Count)

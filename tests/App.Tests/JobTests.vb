@@ -72,6 +72,10 @@ Public Class JobTests
 
         Assert.Equal({1, 4}, page.RowKeys("RadGrid1", "PasswordID"))
         Assert.Equal(2, page.TotalRecords())
+
+        page.PostBack("RadGrid1", "Sort$Title")
+        Assert.Equal({1, 4}, page.RowKeys("RadGrid1", "PasswordID"))
+        Assert.Equal(2, page.TotalRecords())
     End Sub
 
     <Fact>
