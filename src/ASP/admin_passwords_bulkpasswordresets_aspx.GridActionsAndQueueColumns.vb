@@ -42,7 +42,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     Private Function __BuildControl__control105() As Global.System.Web.UI.LiteralControl
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl(global.Microsoft.VisualBasic.ChrW(13) & global.Microsoft.VisualBasic.ChrW(10) & global.Microsoft.VisualBasic.ChrW(13) & global.Microsoft.VisualBasic.ChrW(10) & "                        <div style=""margin-top: 8px;"">" & global.Microsoft.VisualBasic.ChrW(13) & global.Microsoft.VisualBasic.ChrW(10) & global.Microsoft.VisualBasic.ChrW(13) & global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                        <div style=""margin-top: 8px;"">" & vbCrLf & vbCrLf & "                            ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 29308, 90, True})
         Return __ctrl
@@ -55,7 +55,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     Private Function __BuildControl__control106() As Global.System.Web.UI.LiteralControl
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl(global.Microsoft.VisualBasic.ChrW(13) & global.Microsoft.VisualBasic.ChrW(10) & "                                ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 29460, 34, True})
         Return __ctrl
@@ -240,7 +240,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     Private Function __BuildControl__control115() As Global.System.Web.UI.LiteralControl
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl(global.Microsoft.VisualBasic.ChrW(13) & global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                            ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 30808, 30, True})
         Return __ctrl
@@ -288,7 +288,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     Private Function __BuildControl__control116() As Global.System.Web.UI.LiteralControl
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl(global.Microsoft.VisualBasic.ChrW(13) & global.Microsoft.VisualBasic.ChrW(10) & "                        </div>" & global.Microsoft.VisualBasic.ChrW(13) & global.Microsoft.VisualBasic.ChrW(10) & global.Microsoft.VisualBasic.ChrW(13) & global.Microsoft.VisualBasic.ChrW(10) & "                        <br />" & global.Microsoft.VisualBasic.ChrW(13) & global.Microsoft.VisualBasic.ChrW(10) & "                        " & global.Microsoft.VisualBasic.ChrW(13) & global.Microsoft.VisualBasic.ChrW(10) & "                        <div class=""title"">")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                        </div>" & vbCrLf & vbCrLf & "                        <br />" & vbCrLf & "                        " & vbCrLf & "                        <div class=""title"">")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 30844, 137, True})
         Return __ctrl
@@ -319,7 +319,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     Private Function __BuildControl__control117() As Global.System.Web.UI.LiteralControl
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;&nbsp;Password Reset Queue</div>" & global.Microsoft.VisualBasic.ChrW(13) & global.Microsoft.VisualBasic.ChrW(10) & "                        ")
+        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;&nbsp;Password Reset Queue</div>" & vbCrLf & "                        ")
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 31085, 64, True})
         Return __ctrl
@@ -332,7 +332,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     Private Function __BuildControl__control122() As Global.System.Web.UI.LiteralControl
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl(global.Microsoft.VisualBasic.ChrW(13) & global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                            ")
 
         __ctrl.TemplateControl = Me
 
@@ -448,7 +448,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     Private Function __BuildControl__control128() As Global.System.Web.UI.LiteralControl
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl(global.Microsoft.VisualBasic.ChrW(13) & global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                        ")
 
         __ctrl.TemplateControl = Me
 
@@ -531,8 +531,8 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl.TemplateControl = Me
 
-        __ctrl.SetStaticString(0, "" & global.Microsoft.VisualBasic.ChrW(13) & global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
-        __ctrl.SetStaticString(1, "" & global.Microsoft.VisualBasic.ChrW(13) & global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
+        __ctrl.SetStaticString(0, vbCrLf & "                                            ")
+        __ctrl.SetStaticString(1, vbCrLf & "                                        ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control132
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 34145, 69, False})
@@ -670,7 +670,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     Private Function __BuildControl__control140() As Global.System.Web.UI.LiteralControl
 
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl(global.Microsoft.VisualBasic.ChrW(13) & global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                            ")
 
         __ctrl.TemplateControl = Me
 

@@ -213,7 +213,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     Private Function __BuildControl__control172() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            <div style=""margin-top: 8px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                            <div style=""margin-top: 8px;"">" & vbCrLf & vbCrLf & "                            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 41260, 92, True})
         ctrl = __ctrl
         Return ctrl
@@ -226,7 +226,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     Private Function __BuildControl__control174() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;|&nbsp;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;|&nbsp;" & vbCrLf & "                            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 41517, 43, True})
         ctrl = __ctrl
         Return ctrl
@@ -239,7 +239,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     Private Function __BuildControl__control176() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;|&nbsp;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "    ")
+        __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;|&nbsp;" & vbCrLf & "    ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 41756, 19, True})
         ctrl = __ctrl
         Return ctrl
@@ -252,7 +252,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     Private Function __BuildControl__control177() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "        ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "        ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 41830, 10, True})
         ctrl = __ctrl
         Return ctrl
@@ -383,7 +383,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     Private Function __BuildControl__control186() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "    ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "    ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 42914, 6, True})
         ctrl = __ctrl
         Return ctrl
@@ -616,7 +616,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     Private Function __BuildControl__control187() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                    </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                    </div>" & vbCrLf & "                </div>" & vbCrLf & "                </div>" & vbCrLf & "            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 42926, 92, True})
         ctrl = __ctrl
         Return ctrl
@@ -629,7 +629,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     Private Function __BuildControl__control188() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "        </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "         ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "        </div>" & vbCrLf & vbCrLf & "         ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 43041, 29, True})
         ctrl = __ctrl
         Return ctrl
@@ -659,7 +659,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     Private Function __BuildControl__control189() As Global.System.Web.UI.LiteralControl
         Dim ctrl As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl("  " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "    ")
+        __ctrl = New Global.System.Web.UI.LiteralControl("  " & vbCrLf & "    ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 43152, 8, True})
         ctrl = __ctrl
         Return ctrl

@@ -54,8 +54,8 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
         __ctrl = New Global.System.Web.UI.DataBoundLiteralControl(2, 1)
         __ctrl.TemplateControl = Me
-        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
-        __ctrl.SetStaticString(1, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
+        __ctrl.SetStaticString(0, vbCrLf & "                                            ")
+        __ctrl.SetStaticString(1, vbCrLf & "                                    </div>" & vbCrLf & "                                        ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control142
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 35732, 217, False})
         Return __ctrl
@@ -138,8 +138,8 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
         __ctrl = New Global.System.Web.UI.DataBoundLiteralControl(2, 1)
         __ctrl.TemplateControl = Me
-        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
-        __ctrl.SetStaticString(1, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
+        __ctrl.SetStaticString(0, vbCrLf & "                                            ")
+        __ctrl.SetStaticString(1, vbCrLf & "                                        ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control145
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 36379, 91, False})
         Return __ctrl
@@ -223,7 +223,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Function __BuildControl__control149() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                            ")
         __ctrl.TemplateControl = Me
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 37031, 46, True})
         Return __ctrl
@@ -279,8 +279,8 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
         __ctrl = New Global.System.Web.UI.DataBoundLiteralControl(2, 1)
         __ctrl.TemplateControl = Me
-        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
-        __ctrl.SetStaticString(1, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
+        __ctrl.SetStaticString(0, vbCrLf & "                                            ")
+        __ctrl.SetStaticString(1, vbCrLf & "                                        ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control151
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 37594, 310, False})
         Return __ctrl
@@ -364,8 +364,8 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
         __ctrl = New Global.System.Web.UI.DataBoundLiteralControl(2, 1)
         __ctrl.TemplateControl = Me
-        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
-        __ctrl.SetStaticString(1, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
+        __ctrl.SetStaticString(0, vbCrLf & "                                            ")
+        __ctrl.SetStaticString(1, vbCrLf & "                                        ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control154
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 38341, 310, False})
         Return __ctrl
@@ -512,8 +512,8 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
         __ctrl = New Global.System.Web.UI.DataBoundLiteralControl(2, 1)
         __ctrl.TemplateControl = Me
-        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
-        __ctrl.SetStaticString(1, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
+        __ctrl.SetStaticString(0, vbCrLf & "                                            ")
+        __ctrl.SetStaticString(1, vbCrLf & "                                        ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control160
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 39495, 95, False})
         Return __ctrl

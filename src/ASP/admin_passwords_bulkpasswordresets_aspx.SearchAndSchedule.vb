@@ -34,11 +34,11 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.System.Web.UI.LiteralControl()
 
-        __ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                        <td style=""width: 10px; vertical-align: top;""></td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                        <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                            <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        __ctrl.Text = vbCrLf &
+            "                                                        </td>" & vbCrLf &
+            "                                                        <td style=""width: 10px; vertical-align: top;""></td>" & vbCrLf &
+            "                                                        <td>" & vbCrLf &
+            "                                                            <br />" & vbCrLf &
             "                                                            "
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 11298, 364, true)
@@ -91,13 +91,13 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.System.Web.UI.LiteralControl()
 
-        __ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                    </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                <table style=""padding: 0px; border: 0px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                    <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                        <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        __ctrl.Text = vbCrLf &
+            "                                                        </td>" & vbCrLf &
+            "                                                    </tr>" & vbCrLf &
+            "                                                </table>" & vbCrLf &
+            "                                                <table style=""padding: 0px; border: 0px;"">" & vbCrLf &
+            "                                                    <tr>" & vbCrLf &
+            "                                                        <td>" & vbCrLf &
             "                                                            "
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 11786, 454, true)
@@ -172,8 +172,8 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.System.Web.UI.LiteralControl()
 
-        __ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        __ctrl.Text = vbCrLf &
+            "                                                        </td>" & vbCrLf &
             "                                                        <td>"
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 12755, 125, true)
@@ -206,21 +206,21 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.System.Web.UI.LiteralControl()
 
-        __ctrl.Text = "</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                    </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                </table>        " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                            </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                        </fieldset>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                    <td style=""vertical-align: top; width: 10px;"">&nbsp;</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                    <td style=""vertical-align: top; width: 500px"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                        <fieldset>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                            <legend>Reset Schedule</legend>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                            <div style=""padding-top: 15px; padding-left: 5px; height: 83px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                   <table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                    <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                        <td style=""vertical-align: top; width: 100px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                            <div style=""padding-bottom: 3px; font-weight: bold;"">Schedule At</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        __ctrl.Text = "</td>" & vbCrLf &
+            "                                                    </tr>" & vbCrLf &
+            "                                                </table>        " & vbCrLf &
+            "                                            </div>" & vbCrLf &
+            "                                        </fieldset>" & vbCrLf &
+            "                                    </td>" & vbCrLf &
+            "                                    <td style=""vertical-align: top; width: 10px;"">&nbsp;</td>" & vbCrLf &
+            "                                    <td style=""vertical-align: top; width: 500px"">" & vbCrLf &
+            "                                        <fieldset>" & vbCrLf &
+            "                                            <legend>Reset Schedule</legend>" & vbCrLf &
+            "                                            <div style=""padding-top: 15px; padding-left: 5px; height: 83px;"">" & vbCrLf & vbCrLf &
+            "                                                   <table>" & vbCrLf &
+            "                                                    <tr>" & vbCrLf &
+            "                                                        <td style=""vertical-align: top; width: 100px;"">" & vbCrLf &
+            "                                                            <div style=""padding-bottom: 3px; font-weight: bold;"">Schedule At</div>" & vbCrLf &
             "                                                            "
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 13047, 1116, true)
@@ -265,8 +265,8 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.System.Web.UI.LiteralControl()
 
-        __ctrl.Text = "                                                            " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                         </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        __ctrl.Text = "                                                            " & vbCrLf &
+            "                                                         </td>" & vbCrLf &
             "                                                        <td style=""vertical-align: bottom;"">"
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 14462, 218, true)
@@ -318,9 +318,9 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.System.Web.UI.LiteralControl()
 
-        __ctrl.Text = "</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                        <td style=""width: 2px; vertical-align: top;""></td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                        <td style=""vertical-align: top;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        __ctrl.Text = "</td>" & vbCrLf &
+            "                                                        <td style=""width: 2px; vertical-align: top;""></td>" & vbCrLf &
+            "                                                        <td style=""vertical-align: top;"">" & vbCrLf &
             "                                                            <div style=""padding-bottom: 8px; font-weight: bold;"">"
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 14765, 319, true)
@@ -351,7 +351,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.System.Web.UI.LiteralControl()
 
-        __ctrl.Text = "</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        __ctrl.Text = "</div>" & vbCrLf &
             "                                                            "
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 15174, 68, true)
@@ -404,10 +404,10 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.System.Web.UI.LiteralControl()
 
-        __ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                        <td style=""width: 2px; vertical-align: top;""></td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                        <td style=""vertical-align: top;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        __ctrl.Text = vbCrLf &
+            "                                                        </td>" & vbCrLf &
+            "                                                        <td style=""width: 2px; vertical-align: top;""></td>" & vbCrLf &
+            "                                                        <td style=""vertical-align: top;"">" & vbCrLf &
             "                                                            <div style=""padding-bottom: 8px; font-weight: bold;"">"
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 15417, 377, true)
@@ -438,7 +438,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.System.Web.UI.LiteralControl()
 
-        __ctrl.Text = "</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        __ctrl.Text = "</div>" & vbCrLf &
             "                                                            "
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 15879, 68, true)
@@ -491,15 +491,15 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.System.Web.UI.LiteralControl()
 
-        __ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                    </tr>                                                  " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                <table style=""padding-top: 6px; border: 0px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                    <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                        <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                            Internal Sites will start processing within a minute, and Remote Sites during the next agent poll." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        __ctrl.Text = vbCrLf &
+            "                                                        </td>" & vbCrLf &
+            "                                                    </tr>                                                  " & vbCrLf &
+            "                                                </table>" & vbCrLf &
+            "                                                <table style=""padding-top: 6px; border: 0px;"">" & vbCrLf &
+            "                                                    <tr>" & vbCrLf &
+            "                                                        <td>" & vbCrLf &
+            "                                                            Internal Sites will start processing within a minute, and Remote Sites during the next agent poll." & vbCrLf &
+            "                                                        </td>" & vbCrLf &
             "                                                        <td>"
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 16107, 731, true)
@@ -532,16 +532,16 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.System.Web.UI.LiteralControl()
 
-        __ctrl.Text = "</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                    </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                                </table>  " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                            </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                        </fieldset>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                                </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                            </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                        </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
-            "                        <br />" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        __ctrl.Text = "</td>" & vbCrLf &
+            "                                                    </tr>" & vbCrLf &
+            "                                                </table>  " & vbCrLf &
+            "                                            </div>" & vbCrLf &
+            "                                        </fieldset>" & vbCrLf &
+            "                                    </td>" & vbCrLf &
+            "                                </tr>" & vbCrLf &
+            "                            </table>" & vbCrLf &
+            "                        </div>" & vbCrLf & vbCrLf &
+            "                        <br />" & vbCrLf & vbCrLf &
             "                        <div class=""title"">"
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 17006, 462, true)
@@ -573,7 +573,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.System.Web.UI.LiteralControl()
 
-        __ctrl.Text = "&nbsp;&nbsp;Search Results</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        __ctrl.Text = "&nbsp;&nbsp;Search Results</div>" & vbCrLf &
             "                        "
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 17570, 58, true)
@@ -587,7 +587,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.System.Web.UI.LiteralControl()
 
-        __ctrl.Text = "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) &
+        __ctrl.Text = vbCrLf &
             "                        "
 
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 17685, 26, true)
@@ -619,7 +619,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl.TemplateControl = Me
 
-        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        __ctrl.SetStaticString(0, vbCrLf & "                                            ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control51
         Me.__PageInspector_SetTraceData(__ctrl, Nothing, 18925, 69, false)
 

@@ -40,7 +40,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     Private Function __BuildControl__control58() As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
 
-        __ctrl = New Global.System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                                            ")
         __ctrl.TemplateControl = Me
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 19939, 46, true})
         Return __ctrl
@@ -85,8 +85,8 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.System.Web.UI.DataBoundLiteralControl(2,1)
         __ctrl.TemplateControl = Me
-        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
-        __ctrl.SetStaticString(1, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
+        __ctrl.SetStaticString(0, vbCrLf & "                                                ")
+        __ctrl.SetStaticString(1, vbCrLf & "                                            </div>" & vbCrLf & "                                        ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control60
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 20482, 221, false})
         Return __ctrl
@@ -151,8 +151,8 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.System.Web.UI.DataBoundLiteralControl(2,1)
         __ctrl.TemplateControl = Me
-        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <div style=""margin-right: 16px; float: left;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                ")
-        __ctrl.SetStaticString(1, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
+        __ctrl.SetStaticString(0, vbCrLf & "                                            <div style=""margin-right: 16px; float: left;"">" & vbCrLf & "                                                ")
+        __ctrl.SetStaticString(1, vbCrLf & "                                            </div>" & vbCrLf & "                                        ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control63
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 21224, 305, false})
         Return __ctrl
@@ -237,7 +237,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.System.Web.UI.DataBoundLiteralControl(2,1)
         __ctrl.TemplateControl = Me
-        __ctrl.SetStaticString(1, " " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        __ctrl.SetStaticString(1, " " & vbCrLf & "                                            ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control67
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 22911, 264, false})
         Return __ctrl
@@ -273,11 +273,11 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
     Private Sub __Render__control65(ByVal __w As System.Web.UI.HtmlTextWriter, ByVal parameterContainer As System.Web.UI.Control)
             Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate8/admin/passwords/bulkpasswordresets.aspx", 22159, 46, true})
-        __w.Write("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        __w.Write(vbCrLf & "                                            ")
             Me.__PageInspector_EndRenderTracing(New Object() {__w})
         parameterContainer.Controls(0).RenderControl(__w)
             Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate8/admin/passwords/bulkpasswordresets.aspx", 22768, 46, true})
-        __w.Write("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        __w.Write(vbCrLf & "                                            ")
             Me.__PageInspector_EndRenderTracing(New Object() {__w})
             Me.__PageInspector_BeginRenderTracing(New Object() {__w, "/Passwordstate8/admin/passwords/bulkpasswordresets.aspx", 22814, 47, false})
         If Session("ShowAccountTypeLabel") = True Then
@@ -316,8 +316,8 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.System.Web.UI.DataBoundLiteralControl(2,1)
         __ctrl.TemplateControl = Me
-        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
-        __ctrl.SetStaticString(1, "                                            " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
+        __ctrl.SetStaticString(0, vbCrLf & "                                            ")
+        __ctrl.SetStaticString(1, "                                            " & vbCrLf & "                                        ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control70
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 23680, 310, false})
         Return __ctrl
