@@ -40,26 +40,14 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         parser.AddParsedSubObject(selectedIdsBox)
         literal5 = __BuildControl__control189()
         parser.AddParsedSubObject(literal5)
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = form
-        traceData(1) = Nothing
-        traceData(2) = 6830
-        traceData(3) = 36337
-        traceData(4) = False
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {form, Nothing, 6830, 36337, False})
         Return form
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControl__control190() As Global.System.Web.UI.LiteralControl
         Dim literal As New Global.System.Web.UI.LiteralControl(vbCrLf & "</body>" & vbCrLf & "</html>" & vbCrLf)
-        Dim traceData As Object() = New Object(4) {}
-        traceData(0) = literal
-        traceData(1) = Nothing
-        traceData(2) = 43167
-        traceData(3) = 20
-        traceData(4) = True
-        Me.__PageInspector_SetTraceData(traceData)
+        Me.__PageInspector_SetTraceData(New Object() {literal, Nothing, 43167, 20, True})
         Return literal
     End Function
 

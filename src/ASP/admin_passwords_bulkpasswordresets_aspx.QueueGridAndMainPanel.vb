@@ -7,7 +7,6 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlRadGrid2() As Global.Telerik.Web.UI.RadGrid
-        Dim ctrl As Global.Telerik.Web.UI.RadGrid
         Dim __ctrl As Global.Telerik.Web.UI.RadGrid
         __ctrl = New Global.Telerik.Web.UI.RadGrid
         Me.RadGrid2 = __ctrl
@@ -28,8 +27,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         Me.__BuildControl__control167(__ctrl.ClientSettings)
         Me.__BuildControl__control170(__ctrl.FilterMenu)
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 31149, 10111, False})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -109,7 +107,6 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlRefreshQueuedResetsButton() As Global.System.Web.UI.WebControls.LinkButton
-        Dim ctrl As Global.System.Web.UI.WebControls.LinkButton
         Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
         __ctrl = New Global.System.Web.UI.WebControls.LinkButton
         Me.RefreshQueuedResetsButton = __ctrl
@@ -123,8 +120,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 41352, 165, False})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -132,7 +128,6 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlDeleteQueuedRecordsButton() As Global.System.Web.UI.WebControls.LinkButton
-        Dim ctrl As Global.System.Web.UI.WebControls.LinkButton
         Dim __ctrl As Global.System.Web.UI.WebControls.LinkButton
         __ctrl = New Global.System.Web.UI.WebControls.LinkButton
         Me.DeleteQueuedRecordsButton = __ctrl
@@ -146,8 +141,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(__ctrl1)
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 41560, 196, False})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -155,29 +149,29 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Sub __BuildControl__control119(ByVal __ctrl As Global.Telerik.Web.UI.GridColumnCollection)
-        Dim __gridUpperCol As Global.Telerik.Web.UI.GridColumn
-        __gridUpperCol = Me.__BuildControl__control120()
-        __ctrl.Add(__gridUpperCol)
-        __gridUpperCol = Me.__BuildControl__control129()
-        __ctrl.Add(__gridUpperCol)
-        __gridUpperCol = Me.__BuildControl__control130()
-        __ctrl.Add(__gridUpperCol)
-        __gridUpperCol = Me.__BuildControl__control134()
-        __ctrl.Add(__gridUpperCol)
-        __gridUpperCol = Me.__BuildControl__control138()
-        __ctrl.Add(__gridUpperCol)
-        __gridUpperCol = Me.__BuildControl__control143()
-        __ctrl.Add(__gridUpperCol)
-        __gridUpperCol = Me.__BuildControl__control147()
-        __ctrl.Add(__gridUpperCol)
-        __gridUpperCol = Me.__BuildControl__control152()
-        __ctrl.Add(__gridUpperCol)
-        __gridUpperCol = Me.__BuildControl__control155()
-        __ctrl.Add(__gridUpperCol)
-        __gridUpperCol = Me.__BuildControl__control158()
-        __ctrl.Add(__gridUpperCol)
-        __gridUpperCol = Me.__BuildControl__control162()
-        __ctrl.Add(__gridUpperCol)
+        Dim column As Global.Telerik.Web.UI.GridColumn
+        column = Me.__BuildControl__control120()
+        __ctrl.Add(column)
+        column = Me.__BuildControl__control129()
+        __ctrl.Add(column)
+        column = Me.__BuildControl__control130()
+        __ctrl.Add(column)
+        column = Me.__BuildControl__control134()
+        __ctrl.Add(column)
+        column = Me.__BuildControl__control138()
+        __ctrl.Add(column)
+        column = Me.__BuildControl__control143()
+        __ctrl.Add(column)
+        column = Me.__BuildControl__control147()
+        __ctrl.Add(column)
+        column = Me.__BuildControl__control152()
+        __ctrl.Add(column)
+        column = Me.__BuildControl__control155()
+        __ctrl.Add(column)
+        column = Me.__BuildControl__control158()
+        __ctrl.Add(column)
+        column = Me.__BuildControl__control162()
+        __ctrl.Add(column)
     End Sub
 
     '''<summary>
@@ -185,12 +179,10 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control173() As Global.System.Web.UI.LiteralControl
-        Dim ctrl As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
         __ctrl = New Global.System.Web.UI.LiteralControl("Refresh Grid")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 41488, 12, True})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -198,12 +190,10 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control175() As Global.System.Web.UI.LiteralControl
-        Dim ctrl As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
         __ctrl = New Global.System.Web.UI.LiteralControl("Delete All Queued Records")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 41714, 25, True})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -211,12 +201,10 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control172() As Global.System.Web.UI.LiteralControl
-        Dim ctrl As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
         __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "                            <div style=""margin-top: 8px;"">" & vbCrLf & vbCrLf & "                            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 41260, 92, True})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -224,12 +212,10 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control174() As Global.System.Web.UI.LiteralControl
-        Dim ctrl As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
         __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;|&nbsp;" & vbCrLf & "                            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 41517, 43, True})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -237,12 +223,10 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control176() As Global.System.Web.UI.LiteralControl
-        Dim ctrl As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
         __ctrl = New Global.System.Web.UI.LiteralControl("&nbsp;|&nbsp;" & vbCrLf & "    ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 41756, 19, True})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -250,12 +234,10 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control177() As Global.System.Web.UI.LiteralControl
-        Dim ctrl As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
         __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "        ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 41830, 10, True})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -263,15 +245,13 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control179() As Global.Telerik.Web.UI.RadComboBoxItem
-        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl.ApplyStyleSheetSkin(Me.Page)
         __ctrl.Text = "Grid Layout Actions..."
         __ctrl.Font.Italic = True
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 42045, 76, False})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -279,7 +259,6 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control180() As Global.Telerik.Web.UI.RadComboBoxItem
-        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -287,8 +266,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         __ctrl.Value = "10"
         __ctrl.ImageUrl = "/images/black-bars-10-16.png"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 42139, 105, False})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -296,7 +274,6 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control181() As Global.Telerik.Web.UI.RadComboBoxItem
-        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -304,8 +281,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         __ctrl.Value = "20"
         __ctrl.ImageUrl = "/images/black-bars-20-16.png"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 42262, 105, False})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -313,7 +289,6 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control182() As Global.Telerik.Web.UI.RadComboBoxItem
-        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -321,8 +296,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         __ctrl.Value = "30"
         __ctrl.ImageUrl = "/images/black-bars-30-16.png"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 42385, 105, False})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -330,7 +304,6 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control183() As Global.Telerik.Web.UI.RadComboBoxItem
-        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -338,8 +311,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         __ctrl.Value = "40"
         __ctrl.ImageUrl = "/images/black-bars-40-16.png"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 42508, 105, False})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -347,7 +319,6 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control184() As Global.Telerik.Web.UI.RadComboBoxItem
-        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -355,8 +326,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         __ctrl.Value = "50"
         __ctrl.ImageUrl = "/images/black-bars-50-16.png"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 42631, 105, False})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -364,7 +334,6 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control185() As Global.Telerik.Web.UI.RadComboBoxItem
-        Dim ctrl As Global.Telerik.Web.UI.RadComboBoxItem
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl = New Global.Telerik.Web.UI.RadComboBoxItem
         __ctrl.ApplyStyleSheetSkin(Me.Page)
@@ -372,8 +341,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         __ctrl.Value = "0"
         __ctrl.ImageUrl = "/images/black-bars-all-16.png"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 42754, 106, False})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -381,12 +349,10 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control186() As Global.System.Web.UI.LiteralControl
-        Dim ctrl As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
         __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "    ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 42914, 6, True})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -394,7 +360,6 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlDiv1() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlGenericControl
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlGenericControl("div")
         Me.Div1 = __ctrl
@@ -412,8 +377,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         __ctrl3 = Me.__BuildControl__control186()
         __parser.AddParsedSubObject(__ctrl3)
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 41775, 1151, False})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -443,7 +407,6 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGridActionsComboBox2() As Global.Telerik.Web.UI.RadComboBox
-        Dim ctrl As Global.Telerik.Web.UI.RadComboBox
         Dim __ctrl As Global.Telerik.Web.UI.RadComboBox
         __ctrl = New Global.Telerik.Web.UI.RadComboBox
         Me.GridActionsComboBox2 = __ctrl
@@ -455,8 +418,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         __ctrl.OnClientSelectedIndexChanging = "GridActionsIndexChanging"
         Me.__BuildControl__control178(__ctrl.Items)
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 41840, 1074, False})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -464,7 +426,6 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlMainPanel() As Global.Telerik.Web.UI.RadAjaxPanel
-        Dim ctrl As Global.Telerik.Web.UI.RadAjaxPanel
         Dim __ctrl As Global.Telerik.Web.UI.RadAjaxPanel
         __ctrl = New Global.Telerik.Web.UI.RadAjaxPanel
         Me.MainPanel = __ctrl
@@ -605,8 +566,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         __ctrl43 = Me.__BuildControl__control187()
         __parser.AddParsedSubObject(__ctrl43)
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 7845, 35196, False})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -614,12 +574,10 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control187() As Global.System.Web.UI.LiteralControl
-        Dim ctrl As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
         __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & vbCrLf & "                    </div>" & vbCrLf & "                </div>" & vbCrLf & "                </div>" & vbCrLf & "            ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 42926, 92, True})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -627,12 +585,10 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control188() As Global.System.Web.UI.LiteralControl
-        Dim ctrl As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
         __ctrl = New Global.System.Web.UI.LiteralControl(vbCrLf & "        </div>" & vbCrLf & vbCrLf & "         ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 43041, 29, True})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -640,7 +596,6 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlSelectedIDs() As Global.System.Web.UI.WebControls.TextBox
-        Dim ctrl As Global.System.Web.UI.WebControls.TextBox
         Dim __ctrl As Global.System.Web.UI.WebControls.TextBox
         __ctrl = New Global.System.Web.UI.WebControls.TextBox
         Me.SelectedIDs = __ctrl
@@ -648,8 +603,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         __ctrl.ID = "SelectedIDs"
         __ctrl.Attributes("style") = "display: none;"
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 43070, 82, False})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -657,12 +611,10 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControl__control189() As Global.System.Web.UI.LiteralControl
-        Dim ctrl As Global.System.Web.UI.LiteralControl
         Dim __ctrl As Global.System.Web.UI.LiteralControl
         __ctrl = New Global.System.Web.UI.LiteralControl("  " & vbCrLf & "    ")
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 43152, 8, True})
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
 End Class

@@ -133,8 +133,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         Dim __ctrl As Telerik.Web.UI.GridTemplateColumn
         __ctrl = New Telerik.Web.UI.GridTemplateColumn
 
-        Dim tmp As New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf __BuildControl__control79), Nothing)
-        __ctrl.ItemTemplate = tmp
+        __ctrl.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf __BuildControl__control79), Nothing)
         __ctrl.UniqueName = "ResetStatus"
         __ctrl.Visible = True
         __ctrl.SortExpression = "ResetStatus"
@@ -263,8 +262,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         Dim __ctrl As Telerik.Web.UI.GridTemplateColumn
         __ctrl = New Telerik.Web.UI.GridTemplateColumn
 
-        Dim tmp As New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf __BuildControl__control87), Nothing)
-        __ctrl.ItemTemplate = tmp
+        __ctrl.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf __BuildControl__control87), Nothing)
         __ctrl.UniqueName = "HeartbeatStatus"
         __ctrl.Visible = True
         __ctrl.SortExpression = "HeartbeatStatus"
@@ -309,8 +307,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         Dim __ctrl As Telerik.Web.UI.GridTemplateColumn
         __ctrl = New Telerik.Web.UI.GridTemplateColumn
 
-        Dim tmp As New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf __BuildControl__control95), Nothing)
-        __ctrl.ItemTemplate = tmp
+        __ctrl.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf __BuildControl__control95), Nothing)
         __ctrl.DataField = "Dependencies"
         __ctrl.UniqueName = "Dependencies"
         __ctrl.SortExpression = "Dependencies"

@@ -19,9 +19,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.Telerik.Web.UI.GridTemplateColumn()
 
-        Dim __parser As System.Web.UI.ITemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control54),Nothing)
-
-        __ctrl.ItemTemplate = __parser
+        __ctrl.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control54),Nothing)
         __ctrl.DataField = "Title"
         __ctrl.UniqueName = "Title"
         __ctrl.SortExpression = "Title"
@@ -129,9 +127,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.Telerik.Web.UI.GridTemplateColumn()
 
-        Dim __parser As System.Web.UI.ITemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control57),Nothing)
-
-        __ctrl.ItemTemplate = __parser
+        __ctrl.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control57),Nothing)
         __ctrl.UniqueName = "DomainOrHost"
         __ctrl.DataField = "DomainOrHost"
         __ctrl.SortExpression = "DomainOrHost"
@@ -185,9 +181,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.Telerik.Web.UI.GridTemplateColumn()
 
-        Dim __parser As System.Web.UI.ITemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control62),Nothing)
-
-        __ctrl.ItemTemplate = __parser
+        __ctrl.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control62),Nothing)
         __ctrl.UniqueName = "UserName"
         __ctrl.DataField = "UserName"
         __ctrl.SortExpression = "UserName"
@@ -294,9 +288,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.Telerik.Web.UI.GridTemplateColumn()
 
-        Dim __parser As System.Web.UI.ITemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control65),Nothing)
-
-        __ctrl.ItemTemplate = __parser
+        __ctrl.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control65),Nothing)
         __ctrl.DataField = "AccountType"
         __ctrl.UniqueName = "AccountType"
         __ctrl.SortExpression = "AccountType"
@@ -350,9 +342,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.Telerik.Web.UI.GridTemplateColumn()
 
-        Dim __parser As System.Web.UI.ITemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control69),Nothing)
-
-        __ctrl.ItemTemplate = __parser
+        __ctrl.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control69),Nothing)
         __ctrl.DataField = "Description"
         __ctrl.UniqueName = "Description"
         __ctrl.SortExpression = "Description"
@@ -402,9 +392,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.Telerik.Web.UI.GridTemplateColumn()
 
-        Dim __parser As System.Web.UI.ITemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control72),Nothing)
-
-        __ctrl.ItemTemplate = __parser
+        __ctrl.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control72),Nothing)
         __ctrl.DataField = "TreePath"
         __ctrl.UniqueName = "TreePath"
         __ctrl.SortExpression = "TreePath"
@@ -454,9 +442,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         __ctrl = New Global.Telerik.Web.UI.GridTemplateColumn()
 
-        Dim __parser As System.Web.UI.ITemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control75),Nothing)
-
-        __ctrl.ItemTemplate = __parser
+        __ctrl.ItemTemplate = New System.Web.UI.CompiledBindableTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control75),Nothing)
         __ctrl.DataField = "SiteLocation"
         __ctrl.UniqueName = "SiteLocation"
         __ctrl.SortExpression = "SiteLocation"
