@@ -18,7 +18,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         __ctrl.ID = "PasswordsPanel"
 
         textLiteral = __BuildControl__control45()
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(textLiteral)
 
 
@@ -265,7 +265,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
 
         c1 = __BuildControl__control106()
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(c1)
 
 
@@ -467,7 +467,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         Dim c3 As Global.System.Web.UI.LiteralControl
 
         c1 = __BuildControl__control122()
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(c1)
 
         c2 = __BuildControl__control123()
@@ -558,7 +558,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         Dim c1 As Global.System.Web.UI.DataBoundLiteralControl
 
         c1 = __BuildControl__control132()
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(c1)
     End Sub
 
@@ -630,7 +630,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         Dim c1 As Global.System.Web.UI.DataBoundLiteralControl
 
         c1 = __BuildControl__control136()
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
         __parser.AddParsedSubObject(c1)
     End Sub
 

@@ -88,7 +88,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub __BuildControl__control139(ByVal __ctrl As Global.System.Web.UI.Control)
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl
         __ctrl1 = Me.__BuildControl__control140()
@@ -172,7 +172,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub __BuildControl__control144(ByVal __ctrl As Global.System.Web.UI.Control)
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         Dim __ctrl1 As Global.System.Web.UI.DataBoundLiteralControl
         __ctrl1 = Me.__BuildControl__control145()
@@ -313,7 +313,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub __BuildControl__control148(ByVal __ctrl As Global.System.Web.UI.Control)
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         Dim __ctrl1 As Global.System.Web.UI.LiteralControl
         __ctrl1 = Me.__BuildControl__control149()
@@ -398,7 +398,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub __BuildControl__control153(ByVal __ctrl As Global.System.Web.UI.Control)
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         Dim __ctrl1 As Global.System.Web.UI.DataBoundLiteralControl
         __ctrl1 = Me.__BuildControl__control154()
@@ -471,7 +471,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub __BuildControl__control156(ByVal __ctrl As Global.System.Web.UI.Control)
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         Dim __ctrl1 As Global.System.Web.UI.DataBoundLiteralControl
         __ctrl1 = Me.__BuildControl__control157()
@@ -546,7 +546,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub __BuildControl__control159(ByVal __ctrl As Global.System.Web.UI.Control)
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         Dim __ctrl1 As Global.System.Web.UI.DataBoundLiteralControl
         __ctrl1 = Me.__BuildControl__control160()
@@ -631,7 +631,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
     Private Sub __BuildControl__control163(ByVal __ctrl As Global.System.Web.UI.Control)
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         Dim __ctrl1 As Global.System.Web.UI.DataBoundLiteralControl
         __ctrl1 = Me.__BuildControl__control164()

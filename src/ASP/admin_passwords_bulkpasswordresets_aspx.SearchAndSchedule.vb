@@ -76,7 +76,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         ctrl1 = Me.__BuildControl__control26()
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(ctrl1)
 
@@ -303,7 +303,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         ctrl1 = Me.__BuildControl__control35()
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(ctrl1)
 
@@ -389,7 +389,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         ctrl1 = Me.__BuildControl__control38()
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(ctrl1)
 
@@ -476,7 +476,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         ctrl1 = Me.__BuildControl__control41()
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(ctrl1)
 
@@ -644,7 +644,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
 
         databoundliteralcontrol1 = Me.__BuildControl__control51()
 
-        Dim __parser As Global.System.Web.UI.IParserAccessor = CType(__ctrl, Global.System.Web.UI.IParserAccessor)
+        Dim __parser As Global.System.Web.UI.IParserAccessor = __ctrl
 
         __parser.AddParsedSubObject(databoundliteralcontrol1)
 

@@ -137,7 +137,7 @@ Namespace ASP
             Dim codeBlock As New RadCodeBlock()
             ' Rendering is delegated to __Render__control7, so this block's output is written
             ' directly rather than from child controls.
-            DirectCast(codeBlock, Control).SetRenderMethodDelegate(New RenderMethod(AddressOf __Render__control7))
+            codeBlock.SetRenderMethodDelegate(New RenderMethod(AddressOf __Render__control7))
             Me.__PageInspector_SetTraceData(New Object() {codeBlock, Nothing, 743, 1030, False})
             Return codeBlock
         End Function
@@ -164,8 +164,8 @@ Namespace ASP
             ' The field is assigned here so page code can reach this block by name. The unnamed
             ' block above has no field.
             RadCodeBlock1 = codeBlock
-            DirectCast(codeBlock, Control).ID = "RadCodeBlock1"
-            DirectCast(codeBlock, Control).SetRenderMethodDelegate(New RenderMethod(AddressOf __RenderRadCodeBlock1))
+            codeBlock.ID = "RadCodeBlock1"
+            codeBlock.SetRenderMethodDelegate(New RenderMethod(AddressOf __RenderRadCodeBlock1))
             Me.__PageInspector_SetTraceData(New Object() {codeBlock, Nothing, 1779, 5028, False})
             Return codeBlock
         End Function
@@ -245,10 +245,10 @@ Namespace ASP
         Private Function __BuildControlRadScriptManager1() As RadScriptManager
             Dim scriptManager As New RadScriptManager()
             RadScriptManager1 = scriptManager
-            DirectCast(scriptManager, Control).ID = "RadScriptManager1"
+            scriptManager.ID = "RadScriptManager1"
             ' AsyncPostBackTimeout is in seconds; 3600 lets a partial postback wait up to one hour
             ' before the client gives up.
-            DirectCast(scriptManager, ScriptManager).AsyncPostBackTimeout = 3600
+            scriptManager.AsyncPostBackTimeout = 3600
             Me.__PageInspector_SetTraceData(New Object() {scriptManager, Nothing, 6872, 119, False})
             Return scriptManager
         End Function
@@ -324,8 +324,8 @@ Namespace ASP
             RadAjaxManager1 = ajaxManager
             ' The theme skin is applied before the explicit settings below. Values set afterwards
             ' override anything the skin supplies.
-            DirectCast(ajaxManager, Control).ApplyStyleSheetSkin(Me)
-            DirectCast(ajaxManager, Control).ID = "RadAjaxManager1"
+            ajaxManager.ApplyStyleSheetSkin(Me)
+            ajaxManager.ID = "RadAjaxManager1"
             ' This is set as a raw string attribute, not through a typed property. A mistyped name
             ' or value is not caught at build time.
             DirectCast(ajaxManager, IAttributeAccessor).SetAttribute("AsyncPostBackTimeout", "3600")
@@ -425,18 +425,15 @@ Namespace ASP
         Private Function __BuildControlUserAccounts() As RadAutoCompleteBox
             Dim autoComplete As New RadAutoCompleteBox()
             UserAccounts = autoComplete
-            DirectCast(autoComplete, Control).ApplyStyleSheetSkin(Me)
+            autoComplete.ApplyStyleSheetSkin(Me)
             ' Each drop-down entry is built from this template, which shows DisplayName. It must
             ' stay in step with DataTextField below.
             autoComplete.DropDownItemTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control22))
-            DirectCast(autoComplete, Control).ID = "UserAccounts"
+            autoComplete.ID = "UserAccounts"
             ' Width and DropDownWidth are both 323px so the list lines up with the input box.
-            Dim size As Unit = New Unit(323.0R, UnitType.Pixel)
-            DirectCast(autoComplete, RadDataBoundControl).Width = size
-            size = New Unit(323.0R, UnitType.Pixel)
-            autoComplete.DropDownWidth = size
-            size = New Unit(400.0R, UnitType.Pixel)
-            autoComplete.DropDownHeight = size
+            autoComplete.Width = New Unit(323.0R, UnitType.Pixel)
+            autoComplete.DropDownWidth = New Unit(323.0R, UnitType.Pixel)
+            autoComplete.DropDownHeight = New Unit(400.0R, UnitType.Pixel)
             autoComplete.Skin = "Metro"
             ' At most 50 matches are shown. Users beyond that must be reached by typing a narrower
             ' search.

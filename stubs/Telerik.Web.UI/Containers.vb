@@ -6,7 +6,7 @@
 
 Namespace Telerik.Web.UI
 
-    ''' <summary>A plain ScriptManager; the page casts it to one.</summary>
+    ''' <summary>A plain ScriptManager.</summary>
     Public Class RadScriptManager
         Inherits ScriptManager
 
