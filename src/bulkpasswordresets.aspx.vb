@@ -5,9 +5,6 @@ Imports Telerik.Web.UI
 Partial Public Class admin_passwords_bulkpasswordresets
     Inherits System.Web.UI.Page
 
-    Public Sub New()
-    End Sub
-
     Protected Sub Page_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' Postbacks are checked here, before any handler runs. Redirect with True ends the
@@ -144,10 +141,10 @@ Partial Public Class admin_passwords_bulkpasswordresets
 
     Private Sub RadGrid1_NeedDataSource(sender As Object, e As Telerik.Web.UI.GridNeedDataSourceEventArgs) Handles RadGrid1.NeedDataSource
 
-        Dim DT As DataTable = New DataTable()
+        Dim DT As DataTable
 
         ' The same search as SearchButton_Click, so a rebind, sort or page keeps the chosen user.
-        If Me.UserAccounts.Entries.Count = "0" Then
+        If Me.UserAccounts.Entries.Count = 0 Then
             DT = Passwordstate.Password.QueryPasswords_AdminBulkReset("", "", Me.Sites.SelectedValue)
         Else
             DT = Passwordstate.User.QueryLastAccessedVSUpdated(Me.UserAccounts.Entries(0).Value.ToString(), Me.UserOptions.SelectedValue, True, Me.Sites.SelectedValue)
@@ -167,11 +164,11 @@ Partial Public Class admin_passwords_bulkpasswordresets
     End Sub
 
     Private Sub SearchButton_Click(sender As Object, e As EventArgs) Handles SearchButton.Click
-        Dim DT As DataTable = New DataTable
+        Dim DT As DataTable
 
         ' With no user chosen, records are listed by site only. Only the first chosen user is
         ' searched.
-        If Me.UserAccounts.Entries.Count = "0" Then
+        If Me.UserAccounts.Entries.Count = 0 Then
             ' Then the user has searched for everything possible
             DT = Passwordstate.Password.QueryPasswords_AdminBulkReset("", "", Me.Sites.SelectedValue)
         Else
@@ -191,20 +188,20 @@ Partial Public Class admin_passwords_bulkpasswordresets
 
         ' "0" turns paging off and is saved as page size 0. "Save" keeps the current size. Any
         ' other value must be a whole number, or CInt throws.
-        Dim i As String = GridActionsComboBox1.SelectedValue
+        Dim SelectedPageSize As String = GridActionsComboBox1.SelectedValue
 
-        If i = "0" Then
+        If SelectedPageSize = "0" Then
             RadGrid1.AllowPaging = False
 
-        ElseIf i = "Save" Then
-            i = CStr(RadGrid1.PageSize)
+        ElseIf SelectedPageSize = "Save" Then
+            SelectedPageSize = CStr(RadGrid1.PageSize)
 
         Else
             RadGrid1.AllowPaging = True
-            RadGrid1.PageSize = CInt(i)
+            RadGrid1.PageSize = CInt(SelectedPageSize)
 
         End If
-        Passwordstate.GridSetting.SaveGridSettings("BulkResets", CStr(Session("ScreenResolution")), RadGrid1, CInt(i))
+        Passwordstate.GridSetting.SaveGridSettings("BulkResets", CStr(Session("ScreenResolution")), RadGrid1, CInt(SelectedPageSize))
         ' Going back to page 0 keeps the page index in range after the page size changes.
         RadGrid1.CurrentPageIndex = 0
         RadGrid1.Rebind()
@@ -214,33 +211,33 @@ Partial Public Class admin_passwords_bulkpasswordresets
         GridActionsComboBox1.SelectedValue = "Grid Layout Actions..."
 
         Dim RunClientJavaScript As String = "displayPopupMessage('Grid Settings Successfully Saved.');"
-        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "runJavaScript", RunClientJavaScript.ToString(), True)
+        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "runJavaScript", RunClientJavaScript, True)
 
     End Sub
 
     Protected Sub GridActionsComboBox2_SelectedIndexChanged(ByVal sender As Object, ByVal e As Telerik.Web.UI.RadComboBoxSelectedIndexChangedEventArgs) Handles GridActionsComboBox2.SelectedIndexChanged
 
-        Dim i As String = GridActionsComboBox2.SelectedValue
+        Dim SelectedPageSize As String = GridActionsComboBox2.SelectedValue
 
-        If i = "0" Then
+        If SelectedPageSize = "0" Then
             RadGrid2.AllowPaging = False
 
-        ElseIf i = "Save" Then
-            i = CStr(RadGrid2.PageSize)
+        ElseIf SelectedPageSize = "Save" Then
+            SelectedPageSize = CStr(RadGrid2.PageSize)
 
         Else
             RadGrid2.AllowPaging = True
-            RadGrid2.PageSize = CInt(i)
+            RadGrid2.PageSize = CInt(SelectedPageSize)
 
         End If
-        Passwordstate.GridSetting.SaveGridSettings("BulkResetsQueue", CStr(Session("ScreenResolution")), RadGrid2, CInt(i))
+        Passwordstate.GridSetting.SaveGridSettings("BulkResetsQueue", CStr(Session("ScreenResolution")), RadGrid2, CInt(SelectedPageSize))
         RadGrid2.CurrentPageIndex = 0
         RadGrid2.Rebind()
 
         GridActionsComboBox2.SelectedValue = "Grid Layout Actions..."
 
         Dim RunClientJavaScript As String = "displayPopupMessage('Grid Settings Successfully Saved.');"
-        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "runJavaScript", RunClientJavaScript.ToString(), True)
+        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "runJavaScript", RunClientJavaScript, True)
 
     End Sub
 
@@ -266,20 +263,20 @@ Partial Public Class admin_passwords_bulkpasswordresets
         RadGrid2.Rebind()
 
         Dim RunClientJavaScript As String = "QueueEmptied();"
-        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "runJavaScript", RunClientJavaScript.ToString(), True)
+        ScriptManager.RegisterStartupScript(Me, Me.GetType(), "runJavaScript", RunClientJavaScript, True)
     End Sub
 
     Private Sub AddSelectedRecordsButton_Click(sender As Object, e As EventArgs) Handles AddSelectedRecordsButton.Click
 
-        If Me.SelectedIDs.Text.ToString() <> "" Then
+        If Me.SelectedIDs.Text <> "" Then
 
             ' The IDs arrive comma separated with a trailing comma. For example, "12,15," gives
             ' "12" and "15". Each ID is queued on its own with the same reset time, and duplicates
             ' are not removed.
-            Dim TrimmedIDs As String = Me.SelectedIDs.Text.ToString().TrimEnd(New Char() {","c})
-            Dim SpiltIDs As String() = TrimmedIDs.Split(New Char() {","c})
+            Dim TrimmedIDs As String = Me.SelectedIDs.Text.TrimEnd(New Char() {","c})
+            Dim SplitIDs As String() = TrimmedIDs.Split(New Char() {","c})
 
-            For Each strID As String In SpiltIDs
+            For Each strID As String In SplitIDs
                 Passwordstate.Password.QueuePasswordReset(strID, Me.RadDatePicker1.DbSelectedDate)
             Next
 
@@ -294,9 +291,9 @@ Partial Public Class admin_passwords_bulkpasswordresets
 
     Private Sub AddAllRecordsButton_Click(sender As Object, e As EventArgs) Handles AddAllRecordsButton.Click
 
-        Dim DT As DataTable = New DataTable()
+        Dim DT As DataTable
 
-        If Me.UserAccounts.Entries.Count = "0" Then
+        If Me.UserAccounts.Entries.Count = 0 Then
             ' Then the user has searched for everything possible
             DT = Passwordstate.Password.QueryPasswords_AdminBulkReset("", "", Me.Sites.SelectedValue)
         Else
