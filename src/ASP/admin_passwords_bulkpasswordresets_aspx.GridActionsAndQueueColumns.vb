@@ -9,7 +9,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
     Private Function __BuildControlPasswordsPanel() As Global.Telerik.Web.UI.RadAjaxPanel
 
         Dim textLiteral As Global.System.Web.UI.LiteralControl
-        Dim labelText As Global.System.Web.UI.LiteralControl
+        Dim closingLiteral As Global.System.Web.UI.LiteralControl
 
         Dim __ctrl As Global.Telerik.Web.UI.RadAjaxPanel
         __ctrl = New Global.Telerik.Web.UI.RadAjaxPanel()
@@ -27,8 +27,8 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         __parser.AddParsedSubObject(grid)
 
 
-        labelText = __BuildControl__control104()
-        __parser.AddParsedSubObject(labelText)
+        closingLiteral = __BuildControl__control104()
+        __parser.AddParsedSubObject(closingLiteral)
 
 
         Me.__PageInspector_SetTraceData(New Object() {__ctrl, Nothing, 17628, 11680, False})

@@ -39,7 +39,7 @@ Partial Public Class admin_passwords_bulkpasswordresets_aspx
         Container = CType(target.BindingContainer, Global.Telerik.Web.UI.GridItem)
 
         target.ImageUrl = Global.System.Convert.ToString(IIf(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "ADAccount").ToString) = "False", "~/images/black-hosts-16.png", "~/images/black-active-directory-16.png"), Global.System.Globalization.CultureInfo.CurrentCulture)
-        target.Visible = CBool(IIf(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "DomainOrHost").ToString) = "", "false", "true"))
+        target.Visible = IIf(Global.System.Web.HttpUtility.HtmlEncode(Global.System.Web.UI.DataBinder.Eval(Container.DataItem, "DomainOrHost").ToString) = "", False, True)
 
     End Sub
 
